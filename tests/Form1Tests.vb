@@ -1,0 +1,34 @@
+Public Class Form1Tests
+
+    ' Shows Form1 as the program does, types the input into TextBox1, clicks the buttons and reads TextBox2.
+    Private Shared Function Run(ByVal input As String, ByVal ParamArray buttons() As String) As String
+        Using form As New My_Encrypter_v1._2.Form1()
+            form.Show()
+            form.Controls("TextBox1").Text = input
+            For Each name As String In buttons
+                CType(form.Controls(name), Button).PerformClick()
+            Next
+            Return form.Controls("TextBox2").Text
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub EncryptSubstitutesByTheTableAndLeavesUpperCase()
+        Assert.Equal("&(^(&^*)**^^&*(^&*(&*^%^&*~`.'Q", Run("abz e10Q", "Button1"))
+    End Sub
+
+    <Fact>
+    Public Sub DecryptGivesTheTextBack()
+        Assert.Equal("hello world 123", Run("hello world 123", "Button1", "Button2"))
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheEncryptedText()
+        Assert.Equal("", Run("hello", "Button1", "Button3"))
+    End Sub
+
+    <Fact>
+    Public Sub EncryptOfAnEmptyFieldLeavesItEmpty()
+        Assert.Equal("", Run("", "Button1"))
+    End Sub
+End Class
