@@ -119,7 +119,7 @@ Public Class Form1
         TextBox2.Text = ""
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         MsgBox("My own Encryption so only i know the keys to it your safe", MsgBoxStyle.Information)
     End Sub
 

@@ -31,4 +31,25 @@ Public Class Form1Tests
     Public Sub EncryptOfAnEmptyFieldLeavesItEmpty()
         Assert.Equal("", Run("", "Button1"))
     End Sub
+
+    <Fact>
+    Public Sub PictureBoxShowsTheInformationMessage()
+        Dim shown As String = Nothing
+        Using form As New My_Encrypter_v1._2.Form1(), closer As New Timer With {.Interval = 100}
+            ' MsgBox is modal: the timer ticks inside its loop, reads the message and closes the box.
+            AddHandler closer.Tick, Sub()
+                                        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                            If open IsNot form Then
+                                                shown = open.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(open)
+                                                open.Close()
+                                            End If
+                                        Next
+                                    End Sub
+            form.Show()
+            closer.Start()
+            Dim picture As Control = form.Controls("PictureBox1")
+            picture.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(picture, {EventArgs.Empty})
+        End Using
+        Assert.Equal("My own Encryption so only i know the keys to it your safe", shown)
+    End Sub
 End Class
