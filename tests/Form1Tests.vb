@@ -1,6 +1,6 @@
 Public Class Form1Tests
 
-    ' Shows Form1 as the program does, types the input into TextBox1, clicks the buttons and reads TextBox2.
+    ' Shows a Form1, types the input into TextBox1, clicks the buttons and reads TextBox2.
     Private Shared Function Run(ByVal input As String, ByVal ParamArray buttons() As String) As String
         Using form As New My_Encrypter_v1._2.Form1()
             form.Show()
