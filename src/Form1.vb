@@ -42,6 +42,18 @@ Public Class Form1
         TextBox2.Text = TextBox2.Text.Replace("'", "0")
         TextBox2.Text = TextBox2.Text.Replace("~", " ")
         TextBox2.Text = TextBox2.Text.Replace("`", "e")
+        TextBox2.Text = TextBox2.Text.Replace("[!]", ".")
+        TextBox2.Text = TextBox2.Text.Replace("[@]", ",")
+        TextBox2.Text = TextBox2.Text.Replace("[#]", "?")
+        TextBox2.Text = TextBox2.Text.Replace("[$]", "/")
+        TextBox2.Text = TextBox2.Text.Replace("[%]", "\")
+        TextBox2.Text = TextBox2.Text.Replace("[^]", "=")
+        TextBox2.Text = TextBox2.Text.Replace("[&]", "+")
+        TextBox2.Text = TextBox2.Text.Replace("[*]", ":")
+        TextBox2.Text = TextBox2.Text.Replace("[(]", ";")
+        TextBox2.Text = TextBox2.Text.Replace("[)]", "'")
+        TextBox2.Text = TextBox2.Text.Replace("[_]", "~")
+        TextBox2.Text = TextBox2.Text.Replace("[-]", "`")
 
     End Sub
 
@@ -73,6 +85,18 @@ Public Class Form1
         Dim dqm25 As String = "z"
         Dim fqm As String
         fqm = TextBox1.Text
+        fqm = Replace(fqm, ".", "[!]")
+        fqm = Replace(fqm, ",", "[@]")
+        fqm = Replace(fqm, "?", "[#]")
+        fqm = Replace(fqm, "/", "[$]")
+        fqm = Replace(fqm, "\", "[%]")
+        fqm = Replace(fqm, "=", "[^]")
+        fqm = Replace(fqm, "+", "[&]")
+        fqm = Replace(fqm, ":", "[*]")
+        fqm = Replace(fqm, ";", "[(]")
+        fqm = Replace(fqm, "'", "[)]")
+        fqm = Replace(fqm, "~", "[_]")
+        fqm = Replace(fqm, "`", "[-]")
         fqm = Replace(fqm, dqm1, "&(^(&^*)")
         fqm = Replace(fqm, dqm2, "**^^&*(^&*")
         fqm = Replace(fqm, dqm3, "#@$#^%&&^%")
