@@ -20,7 +20,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub DecryptGivesTheTextBack()
         Assert.Equal("hello world 123", Run("hello world 123", "Button1", "Button2"))
-        Assert.Equal("Yes, it's 2.5 km/h? a+b=c; x:y \ ~`", Run("Yes, it's 2.5 km/h? a+b=c; x:y \ ~`", "Button1", "Button2"))
+        Assert.Equal("Yes, it's my 2.5 km/h? a+b=c; x:y \ ~`", Run("Yes, it's my 2.5 km/h? a+b=c; x:y \ ~`", "Button1", "Button2"))
     End Sub
 
     <Fact>
